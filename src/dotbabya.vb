@@ -52,6 +52,7 @@ Public Class dotbabya
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
+        Me.TabControl1.SelectedIndex = 3
         ' Index 0 of TabControl2 is TabPage11, the first page added to it.
         Me.TabControl2.SelectedIndex = 0
 

@@ -33,4 +33,21 @@ Public Class MainWindowTests
             Assert.NotNull(about.Icon)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AboutHelpViewerBringsUpTheHelpPageWithItsAboutTab()
+        Using main As New dotbabya
+            Dim pages = CType(Find(main, "TabControl1"), TabControl)
+            Dim help = CType(Find(main, "TabControl2"), TabControl)
+            pages.SelectedIndex = 1
+            help.SelectedIndex = 2
+            main.Menu.MenuItems(2).MenuItems(1).PerformClick()
+            Assert.Equal(3, pages.SelectedIndex)
+            Assert.Equal(0, help.SelectedIndex)
+
+            help.SelectedIndex = 4
+            ClickOn(Find(main, "Label13"))
+            Assert.Equal(0, help.SelectedIndex)
+        End Using
+    End Sub
 End Class

@@ -1240,7 +1240,7 @@ Partial Class dotbabya
         'MenuItem11
         '
         Me.MenuItem11.Index = 1
-        Me.MenuItem11.Shortcut = System.Windows.Forms.Shortcut.CtrlA
+        Me.MenuItem11.Shortcut = System.Windows.Forms.Shortcut.CtrlH
         Me.MenuItem11.Text = "&About Dalrevex Help Viewer"
         '
         'MenuItem13

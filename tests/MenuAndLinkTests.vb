@@ -1,4 +1,4 @@
-Public Class JobTests
+Public Class MenuAndLinkTests
     Private Shared Function OpenFormsTitled(ByVal title As String) As Form()
         Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = title).ToArray()
     End Function
